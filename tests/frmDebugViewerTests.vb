@@ -1,4 +1,3 @@
-Imports System.Data
 Imports System.Drawing
 Imports System.IO
 Imports System.Windows.Forms
