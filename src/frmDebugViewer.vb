@@ -145,8 +145,8 @@ Public Class frmDebugViewer
         With c_objfrmNewVersion
             .PNM = mcst_strProgramName
             .URI = "ftp://www.example/Version"
-            .UID = "ftpuser"
-            .PWD = "YOUR_FTP_PASSWORD"
+            .UID = System.Configuration.ConfigurationManager.AppSettings("FtpUser")
+            .PWD = System.Configuration.ConfigurationManager.AppSettings("FtpPassword")
             .FNM = My.Application.Info.AssemblyName + ".txt"
             .VER = My.Application.Info.Version.ToString
             .ICO = New System.Drawing.Icon(c_objAsmExe.GetManifestResourceStream("dbgViewer_SQLite.DARUMA_R.ico"))

@@ -161,12 +161,13 @@ Public Class frmDebugViewerTests
     End Sub
 
     ' Needs www.example pointed at this machine (.ci/run does it) and port 21 free.
+    ' The FTP account comes from tests/App.config, as the program's comes from src/App.config.
     <Fact>
     Public Sub Start_WithANewerVersionOnTheServer_ShowsBothVersions()
         Dim root = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), "Version")).Parent.FullName
         File.WriteAllText(Path.Combine(root, "Version", "dbgViewer_SQLite.txt"), "99.0")
         Dim shown As String = Nothing
-        Using server = Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -u ftpuser -P YOUR_FTP_PASSWORD -d " & root)
+        Using server = Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -u tester -P test-password -d " & root)
             Try
                 For i = 1 To 50
                     Try
