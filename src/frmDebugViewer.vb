@@ -55,9 +55,7 @@ Public Class frmDebugViewer
             ' 再取得
             msub_getData()
         Else
-            Dim c_strMsg As String
-            c_strMsg = "データベースファイルが選択されていません"
-            MsgBox(c_strMsg, MsgBoxStyle.Exclamation, mcst_strProgramName)
+            MsgBox("データベースファイルが選択されていません", MsgBoxStyle.Exclamation, mcst_strProgramName)
         End If
     End Sub
     Private Sub msub_getData()
@@ -65,10 +63,8 @@ Public Class frmDebugViewer
         ' sides, so f_strSQL.Trim would throw while no SQL statement has been set.
         If (f_strSQL Is Nothing = False) AndAlso (f_strDataBaseFile.Length > 0 And f_strSQL.Trim.Length > 0) Then
             Dim c_objconSqLite As ZenvaVex.Database.conSQLite
-            Dim o_DT As Object
             c_objconSqLite = New ZenvaVex.Database.conSQLite(f_strDataBaseFile, True)
-            o_DT = c_objconSqLite.gfnc_getDataTable(f_strSQL)
-            DataGridView1.DataSource = o_DT
+            DataGridView1.DataSource = c_objconSqLite.gfnc_getDataTable(f_strSQL)
         End If
     End Sub
     Private Sub frmDebugViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
