@@ -86,7 +86,7 @@ Public Class frmDebugViewer
         Me.Close()
     End Sub
 
-    Private Sub mnuIconBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIconBlue.Click, _
+    Private Sub mnuIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIconBlue.Click, _
             mnuIconGreen.Click, mnuIconBlack.Click, mnuIconRed.Click, mnuIconWhite.Click, _
             mnuIconYellow.Click
         ' アイコン変更
